@@ -13,6 +13,7 @@ Partial Public Class Mainwindow
             Protectionlevel1.Value = Powerlevel.Value
 
             protectionlevel2.Value = 113778
+            protectionlevel3.Value = 481951
         End If
 
         ' Example: a slider value of 200000 sets the bars to 113778, 200000 and 481951.
