@@ -10,7 +10,7 @@ Partial Public Class Mainwindow
 
         '//PRE ENCRYPTION CHECKING
         'CHECK IF MASTER KEY IS BLANK OR ITS GIBBERISH
-        If Char.IsDigit(CType(MasterKey.Text, Char)) = False Then
+        If Char.IsDigit(CType(MasterKey.Text, Char)) = False OrElse Not MasterKey.Text.All(AddressOf Char.IsDigit) Then
 
             'IF MASTER KEY IS EMPTY
             If MasterKey.Text = "Key Needed" Then
@@ -39,7 +39,7 @@ Partial Public Class Mainwindow
 
             'IF MASTER KEY CONTAINS NON-DIGITS
             MainStatus.Text = "Error: Master key:( " & MasterKey.Text & ") contains non-digits."
-            ' Any other text whose leading character is not a digit falls through to this message.
+            ' Any other text that holds a non-digit falls through to this message.
             MsgBox("Master Key contained non-digits. Please go back and use numbers only!", "16", "Encryption Error")
             EncryptionPanel.Visible = False
             AboutPanel.Visible = False
