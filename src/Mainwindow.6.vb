@@ -273,6 +273,7 @@ Partial Public Class Mainwindow
 
             Dim messages() As Byte =
                 inUTF8Encoding.GetBytes(EncryptedBox.Text)
+            fs.Write(inUTF8Encoding.GetPreamble(), 0, inUTF8Encoding.GetPreamble().Length)
             fs.Write(messages, 0, messages.Length)
             fs.Close()
         End If
