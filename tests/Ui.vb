@@ -10,11 +10,7 @@ Imports Halogen_Cipher
 Friend Module Ui
 
     Friend Sub Pump(ByVal milliseconds As Integer)
-        Dim until = Date.Now.AddMilliseconds(milliseconds)
-        Do
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop While Date.Now < until
+        WaitUntil(Function() False, milliseconds)
     End Sub
 
     Friend Function WaitUntil(ByVal condition As Func(Of Boolean), Optional ByVal milliseconds As Integer = 5000) As Boolean
