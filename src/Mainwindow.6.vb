@@ -9,7 +9,7 @@ Partial Public Class Mainwindow
 
     Private Sub SaveAlgorithm_Click(sender As System.Object, e As System.EventArgs) Handles SaveAlgorithm.Click
         SaveFileWindow.InitialDirectory = Application.StartupPath & "\cid"
-        SaveFileWindow.ShowDialog()
+        If SaveFileWindow.ShowDialog() <> DialogResult.OK Then Exit Sub
         If SaveKeyCheck.Checked = True Then
             writeIni(SaveFileWindow.FileName, "MasterKey", "Key", MasterKey.Text)
         Else
@@ -128,7 +128,7 @@ Partial Public Class Mainwindow
     Private Sub LoadAlgorithm_Click(sender As System.Object, e As System.EventArgs) Handles LoadAlgorithm.Click
         On Error Resume Next
         OpenFileWindow.InitialDirectory = Application.StartupPath & "\cid"
-        OpenFileWindow.ShowDialog()
+        If OpenFileWindow.ShowDialog() <> DialogResult.OK Then Exit Sub
         LoadedFileStats.Text = OpenFileWindow.SafeFileName
         Powerlevel.Value = ReadIni(OpenFileWindow.FileName, "Others", "Powerlevel", "")
         NumtoWord1.Text = ReadIni(OpenFileWindow.FileName, "MaskedKeys", "MkNum1", "")
@@ -264,7 +264,7 @@ Partial Public Class Mainwindow
         AlgorithmSettingsPanel.Visible = False
         DecryptionPanel.Visible = False
         SaveTextFileDialog.InitialDirectory = "My Computer"
-        SaveTextFileDialog.ShowDialog()
+        If SaveTextFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         If SaveTextFileDialog.FileName = "" Then
         Else
             Dim SaveText As String = SaveTextFileDialog.FileName
@@ -285,7 +285,7 @@ Partial Public Class Mainwindow
         AlgorithmSettingsPanel.Visible = False
         DecryptionPanel.Visible = True
         OpenTextFileDialog.InitialDirectory = "My Computer"
-        OpenTextFileDialog.ShowDialog()
+        If OpenTextFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         If OpenTextFileDialog.SafeFileName = "" Then
         Else
             Dim o As String = My.Computer.FileSystem.ReadAllText(OpenTextFileDialog.FileName)

@@ -27,6 +27,9 @@ Public Class FileTests
         End Using
         Using w = Open()
             w.AlgorithmSettingsTab.PerformClick()
+            Dim drawn = Fields(w)
+            ClickWithFile(w.OpenFileWindow, "", w.LoadAlgorithm, DialogResult.Cancel)
+            Assert.Equal(drawn, Fields(w))
             ClickWithFile(w.OpenFileWindow, file, w.LoadAlgorithm)
             Assert.Equal(saved, Fields(w))
             Assert.Equal("987", w.MasterKey.Text)
@@ -50,6 +53,9 @@ Public Class FileTests
             Assert.Contains("[Others]" & vbCrLf & "Powerlevel=3000" & vbCrLf, ini)
             Assert.Contains("[CharKeys]" & vbCrLf & "qNumValue=" & w.qNumValue.Text & vbCrLf, ini)
             Assert.DoesNotContain("[MaskedKeys]", ini)
+            w.RefreshKeys.PerformClick()
+            ClickWithFile(w.SaveFileWindow, file, w.SaveAlgorithm, DialogResult.Cancel)
+            Assert.Equal(ini, IO.File.ReadAllText(file))
         End Using
         Using w = Open()
             w.AlgorithmSettingsTab.PerformClick()
@@ -66,9 +72,11 @@ Public Class FileTests
         Using w = Open()
             EnterMasterKey(w, "3")
             Encrypt(w, "ab")
-            ClickWithFile(w.SaveTextFileDialog, "", w.SaveTextFile)
             ClickWithFile(w.SaveTextFileDialog, file, w.SaveTextFile)
             Dim expected = New Text.UTF8Encoding(True).GetPreamble().Concat(Text.Encoding.UTF8.GetBytes(w.EncryptedBox.Text))
+            Assert.Equal(expected, IO.File.ReadAllBytes(file))
+            Encrypt(w, "cd")
+            ClickWithFile(w.SaveTextFileDialog, file, w.SaveTextFile, DialogResult.Cancel)
             Assert.Equal(expected, IO.File.ReadAllBytes(file))
         End Using
         IO.File.Delete(file)
@@ -83,6 +91,9 @@ Public Class FileTests
             ClickWithFile(w.OpenTextFileDialog, file, w.OpenTextFile)
             Assert.Equal("$/123\$", w.EncryptedText.Text)
             Assert.True(w.DecryptionPanel.Visible)
+            w.EncryptedText.Text = "$/456\$"
+            ClickWithFile(w.OpenTextFileDialog, file, w.OpenTextFile, DialogResult.Cancel)
+            Assert.Equal("$/456\$", w.EncryptedText.Text)
         End Using
         IO.File.Delete(file)
     End Sub

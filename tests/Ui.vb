@@ -23,8 +23,8 @@ Friend Module Ui
         Return True
     End Function
 
-    ''' <summary>Runs the action; each modal box or dialog it opens is recorded by its text and closed.</summary>
-    Friend Function Answer(ByVal action As Action) As List(Of String)
+    ''' <summary>Runs the action; each modal box or dialog it opens is recorded by its text and closed, or accepted when the result is OK.</summary>
+    Friend Function Answer(ByVal action As Action, Optional ByVal result As DialogResult = DialogResult.Cancel) As List(Of String)
         Dim seen As New List(Of String)
         Dim closer As New Timer With {.Interval = 50}
         AddHandler closer.Tick,
@@ -32,7 +32,7 @@ Friend Module Ui
                 For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
                     Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                     seen.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
-                    f.Close()
+                    If result = DialogResult.OK Then f.AcceptButton.PerformClick() Else f.Close()
                 Next
             End Sub
         closer.Start()
@@ -125,10 +125,10 @@ Friend Module Ui
             End Sub)
     End Function
 
-    ''' <summary>Clicks a button whose file dialog is answered; the program reads the dialog's FileName.</summary>
-    Friend Sub ClickWithFile(ByVal dialog As FileDialog, ByVal file As String, ByVal button As Button)
+    ''' <summary>Clicks a button whose file dialog is answered with the result; the program reads the dialog's FileName.</summary>
+    Friend Sub ClickWithFile(ByVal dialog As FileDialog, ByVal file As String, ByVal button As Button, Optional ByVal result As DialogResult = DialogResult.OK)
         dialog.FileName = file
-        Assert.Equal(1, Answer(Sub() button.PerformClick()).Count)
+        Assert.Equal(1, Answer(Sub() button.PerformClick(), result).Count)
     End Sub
 
     Friend Sub SetSecondStageKeys(ByVal w As Mainwindow, ByVal letters As String)
