@@ -80,6 +80,7 @@ Partial Public Class Mainwindow
         SpChar25.Text = Int((RandomFraction() * Powerlevel.Value) + 1000) : SpChar26.Text = Int((RandomFraction() * Powerlevel.Value) + 1000)
         SpChar27.Text = Int((RandomFraction() * Powerlevel.Value) + 1000) : SpChar28.Text = Int((RandomFraction() * Powerlevel.Value) + 1000)
         SpChar29.Text = Int((RandomFraction() * Powerlevel.Value) + 1000)
+        RedrawSharedCodes()
 
         ' Md5 the values
         MD5HashPreview.Text = MD5CalcString(qNumValue.Text & wNumValue.Text & eNumValue.Text & rNumValue.Text & tNumValue.Text & _

@@ -20,6 +20,19 @@ Partial Public Class Mainwindow
     End Function
 
     ''' <summary>
+    ''' Draws again every code that an earlier field already holds, so each code stands for one
+    ''' character. The slider's minimum of 3000 leaves room for all 91 codes.
+    ''' </summary>
+    Private Sub RedrawSharedCodes()
+        Dim taken As New HashSet(Of String)
+        For Each code In GroupBox1.Controls.OfType(Of TextBox)()
+            Do Until taken.Add(code.Text)
+                code.Text = Int(SecureRnd() * Powerlevel.Value + 1000)
+            Loop
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Every click replaces all codes at once, so the previous key set is gone from the form unless
     ''' it was saved elsewhere. The hash is computed only after all fields are filled, so it always
     ''' matches the codes currently shown.
@@ -29,11 +42,9 @@ Partial Public Class Mainwindow
 
         ' Each code is floor(draw * Powerlevel.Value + 1000), so no code is below 1000. For
         ' example, with Powerlevel.Value at 500 and a draw of 0.25, the code is 0.25 * 500 + 1000
-        ' = 1125. The codes spread across about Powerlevel.Value consecutive integers. With
-        ' Powerlevel.Value at 0, every field gets 1000.
+        ' = 1125. The codes spread across about Powerlevel.Value consecutive integers.
         qNumValue.Text = Int(SecureRnd() * Powerlevel.Value + 1000)
-        ' Each field takes its own independent draw, so nothing stops two characters from
-        ' receiving the same code. The narrower the slider setting, the more often that happens.
+        ' Each field takes its own draw; RedrawSharedCodes below draws again any code taken twice.
         wNumValue.Text = Int(SecureRnd() * Powerlevel.Value + 1000)
         eNumValue.Text = Int(SecureRnd() * Powerlevel.Value + 1000)
         rNumValue.Text = Int(SecureRnd() * Powerlevel.Value + 1000)
@@ -85,8 +96,7 @@ Partial Public Class Mainwindow
         b2NumValue.Text = Int(SecureRnd() * Powerlevel.Value + 1000)
         n2NumValue.Text = Int(SecureRnd() * Powerlevel.Value + 1000)
         m2NumValue.Text = Int(SecureRnd() * Powerlevel.Value + 1000)
-        ' Digit, symbol and space codes use the same formula and range as the letter codes. A
-        ' digit's code can therefore equal a letter's code.
+        ' Digit, symbol and space codes use the same formula and range as the letter codes.
         Number0Value.Text = Int(SecureRnd() * Powerlevel.Value + 1000)
         Number1Value.Text = Int(SecureRnd() * Powerlevel.Value + 1000)
         Number2Value.Text = Int(SecureRnd() * Powerlevel.Value + 1000)
@@ -126,6 +136,7 @@ Partial Public Class Mainwindow
         SpChar27.Text = Int(SecureRnd() * Powerlevel.Value + 1000)
         SpChar28.Text = Int(SecureRnd() * Powerlevel.Value + 1000)
         SpChar29.Text = Int(SecureRnd() * Powerlevel.Value + 1000)
+        RedrawSharedCodes()
         ' Only the 26 fields from qNumValue through mNumValue feed the hash. Changing any of the
         ' "2" fields, the digit fields, the symbol fields or the space field leaves the hash
         ' unchanged. The codes are joined in this exact order with no separator, so reordering

@@ -30,6 +30,12 @@ Public Class SettingsTests
             Assert.NotEqual(before, Codes(w).Select(Function(c) c.Text).ToList())
             Assert.Equal(Md5Upper(LowerCaseCodes(w)), w.MD5HashPreview.Text)
             Assert.Equal(Halogen_Cipher.My.Resources.Button12.Size, w.RefreshKeys.BackgroundImage.Size)
+
+            w.Powerlevel.Value = 3000
+            For i = 1 To 10
+                w.RefreshKeys.PerformClick()
+                Assert.Equal(91, Codes(w).Select(Function(c) c.Text).Distinct().Count())
+            Next
         End Using
     End Sub
 

@@ -21,6 +21,11 @@ Public Class StartAndWindowTests
             Assert.All(Codes(w), Sub(c) Assert.InRange(CInt(c.Text), 1000, 1000 + w.Powerlevel.Value - 1))
             Assert.Equal(Md5Upper(LowerCaseCodes(w)), w.MD5HashPreview.Text)
             Assert.Equal("Program loaded successfully.", w.MainStatus.Text)
+            For i = 1 To 5
+                Using other = Open()
+                    Assert.Equal(91, Codes(other).Select(Function(c) c.Text).Distinct().Count())
+                End Using
+            Next
         Finally
             forms.Mainwindow.Dispose()
             splash.Dispose()

@@ -70,15 +70,13 @@ Friend Module Ui
     End Function
 
     ''' <summary>
-    ''' Draws a key set at the top power level whose codes are all different: the program lets two
-    ''' characters share a code, and such a key set cannot give every text back.
+    ''' Draws a key set at the top power level: its long codes make it least likely that the joined
+    ''' products of a text hold one code across two others, which decryption cannot tell apart.
     ''' </summary>
     Friend Sub DrawDistinctCodes(ByVal w As Mainwindow)
         w.AlgorithmSettingsTab.PerformClick()
         w.Powerlevel.Value = w.Powerlevel.Maximum
-        Do
-            w.RefreshKeys.PerformClick()
-        Loop Until Codes(w).Select(Function(c) c.Text).Distinct().Count() = Codes(w).Count
+        w.RefreshKeys.PerformClick()
     End Sub
 
     Friend Function Codes(ByVal w As Mainwindow) As List(Of TextBox)
