@@ -117,6 +117,9 @@ Partial Public Class Mainwindow
         EncryptedText.Text = Replace(EncryptedText.Text, Number8Value.Text * MasterKey.Text, "[8]")
         EncryptedText.Text = Replace(EncryptedText.Text, Number9Value.Text * MasterKey.Text, "[9]")
 
+        ' Each code found is now a character or a [digit] mark, so any other digit is left from a
+        ' code that matched nothing.
+        Dim undecoded As Boolean = System.Text.RegularExpressions.Regex.IsMatch(EncryptedText.Text, "(?<!\[)\d|\d(?!\])")
         EncryptedText.Text = Replace(EncryptedText.Text, "[0]", "0")
         EncryptedText.Text = Replace(EncryptedText.Text, "[1]", "1")
         EncryptedText.Text = Replace(EncryptedText.Text, "[2]", "2")
@@ -128,7 +131,7 @@ Partial Public Class Mainwindow
         EncryptedText.Text = Replace(EncryptedText.Text, "[8]", "8")
         EncryptedText.Text = Replace(EncryptedText.Text, "[9]", "9")
         DecryptedText.Text = EncryptedText.Text
-        If Char.IsDigit(DecryptedText.Text) Then
+        If undecoded Then
             EncryptedText.Clear()
             DecryptedText.Clear()
             MainStatus.Text = "Decryption Error: Incorrect Algorithm or master key."

@@ -34,8 +34,14 @@ Public Class CipherTests
             Assert.Equal("", w.EncryptedText.Text)
             Assert.Equal("Decryption successful.", w.MainStatus.Text)
 
+            Encrypt(w, "42 apples")
+            Assert.Empty(Decrypt(w, w.EncryptedBox.Text))
+            Assert.Equal("42 apples", w.DecryptedText.Text)
+
+            Dim failed = {"Unable to decrypt message, Please use the correct algorithm (file) and master key."}
+            Assert.Equal(failed, Decrypt(w, "$/" & Code(w, "qNumValue") * 4321 & "5\$"))
             EnterMasterKey(w, "4322")
-            Assert.Equal({"Unable to decrypt message, Please use the correct algorithm (file) and master key."}, Decrypt(w, encrypted))
+            Assert.Equal(failed, Decrypt(w, encrypted))
             Assert.Equal({"", ""}, {w.EncryptedText.Text, w.DecryptedText.Text})
         End Using
     End Sub
