@@ -9,7 +9,7 @@ Partial Public Class Mainwindow
 
         ' The bar for the slider's band follows the slider value. Other bars here are set to the
         ' band boundaries 113778 and 481951.
-        If Powerlevel.Value > 3000 And Powerlevel.Value < 113778 Then
+        If Powerlevel.Value > 3000 And Powerlevel.Value <= 113778 Then
             Protectionlevel1.Value = Powerlevel.Value
 
             protectionlevel2.Value = 113778
@@ -17,7 +17,7 @@ Partial Public Class Mainwindow
         End If
 
         ' Example: a slider value of 200000 sets the bars to 113778, 200000 and 481951.
-        If Powerlevel.Value > 113778 And Powerlevel.Value < 481951 Then
+        If Powerlevel.Value > 113778 And Powerlevel.Value <= 481951 Then
             Protectionlevel1.Value = 113778
 
             protectionlevel2.Value = Powerlevel.Value
