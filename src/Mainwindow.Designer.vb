@@ -148,7 +148,7 @@ Partial Class Mainwindow
         Me.SaveAlgorithm = New System.Windows.Forms.Button()
         Me.AboutPanel = New System.Windows.Forms.Panel()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
+        Me.DonateLink = New System.Windows.Forms.LinkLabel()
         Me.Label96 = New System.Windows.Forms.Label()
         Me.Label95 = New System.Windows.Forms.Label()
         Me.Label94 = New System.Windows.Forms.Label()
@@ -170,8 +170,8 @@ Partial Class Mainwindow
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.CloseButton = New System.Windows.Forms.Button()
+        Me.MinimizeButton = New System.Windows.Forms.Button()
         Me.Panel1.SuspendLayout()
         Me.EncryptionPanel.SuspendLayout()
         Me.AlgorithmSettingsPanel.SuspendLayout()
@@ -1640,7 +1640,7 @@ Partial Class Mainwindow
         '
         Me.AboutPanel.BackColor = System.Drawing.Color.Transparent
         Me.AboutPanel.Controls.Add(Me.Label4)
-        Me.AboutPanel.Controls.Add(Me.LinkLabel1)
+        Me.AboutPanel.Controls.Add(Me.DonateLink)
         Me.AboutPanel.Controls.Add(Me.Label96)
         Me.AboutPanel.Controls.Add(Me.Label95)
         Me.AboutPanel.Controls.Add(Me.Label94)
@@ -1662,17 +1662,17 @@ Partial Class Mainwindow
         Me.Label4.Text = "This will help me build better programs for the future!"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'LinkLabel1
+        'DonateLink
         '
-        Me.LinkLabel1.AutoSize = True
-        Me.LinkLabel1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LinkLabel1.LinkColor = System.Drawing.Color.White
-        Me.LinkLabel1.Location = New System.Drawing.Point(28, 330)
-        Me.LinkLabel1.Name = "LinkLabel1"
-        Me.LinkLabel1.Size = New System.Drawing.Size(435, 13)
-        Me.LinkLabel1.TabIndex = 4
-        Me.LinkLabel1.TabStop = True
-        Me.LinkLabel1.Text = "Click here to Donate money. Send to jfairweather@mail.example (PayPal)"
+        Me.DonateLink.AutoSize = True
+        Me.DonateLink.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DonateLink.LinkColor = System.Drawing.Color.White
+        Me.DonateLink.Location = New System.Drawing.Point(28, 330)
+        Me.DonateLink.Name = "DonateLink"
+        Me.DonateLink.Size = New System.Drawing.Size(435, 13)
+        Me.DonateLink.TabIndex = 4
+        Me.DonateLink.TabStop = True
+        Me.DonateLink.Text = "Click here to Donate money. Send to jfairweather@mail.example (PayPal)"
         '
         'Label96
         '
@@ -1873,33 +1873,33 @@ Partial Class Mainwindow
         Me.Label6.TabIndex = 26
         Me.Label6.Text = "(version 1.1)"
         '
-        'Button1
+        'CloseButton
         '
-        Me.Button1.BackColor = System.Drawing.Color.DarkSlateGray
-        Me.Button1.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Firebrick
-        Me.Button1.FlatAppearance.MouseOverBackColor = System.Drawing.Color.IndianRed
-        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(706, 0)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(24, 24)
-        Me.Button1.TabIndex = 27
-        Me.Button1.Text = "X"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.CloseButton.BackColor = System.Drawing.Color.DarkSlateGray
+        Me.CloseButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Firebrick
+        Me.CloseButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.IndianRed
+        Me.CloseButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.CloseButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CloseButton.Location = New System.Drawing.Point(706, 0)
+        Me.CloseButton.Name = "CloseButton"
+        Me.CloseButton.Size = New System.Drawing.Size(24, 24)
+        Me.CloseButton.TabIndex = 27
+        Me.CloseButton.Text = "X"
+        Me.CloseButton.UseVisualStyleBackColor = False
         '
-        'Button2
+        'MinimizeButton
         '
-        Me.Button2.BackColor = System.Drawing.Color.DarkSlateGray
-        Me.Button2.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Goldenrod
-        Me.Button2.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Khaki
-        Me.Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button2.Location = New System.Drawing.Point(683, 0)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(24, 24)
-        Me.Button2.TabIndex = 28
-        Me.Button2.Text = "-"
-        Me.Button2.UseVisualStyleBackColor = False
+        Me.MinimizeButton.BackColor = System.Drawing.Color.DarkSlateGray
+        Me.MinimizeButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Goldenrod
+        Me.MinimizeButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Khaki
+        Me.MinimizeButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MinimizeButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MinimizeButton.Location = New System.Drawing.Point(683, 0)
+        Me.MinimizeButton.Name = "MinimizeButton"
+        Me.MinimizeButton.Size = New System.Drawing.Size(24, 24)
+        Me.MinimizeButton.TabIndex = 28
+        Me.MinimizeButton.Text = "-"
+        Me.MinimizeButton.UseVisualStyleBackColor = False
         '
         'Mainwindow
         '
@@ -1909,8 +1909,8 @@ Partial Class Mainwindow
         Me.BackgroundImage = My.Resources.Resources.frame11
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.ClientSize = New System.Drawing.Size(730, 440)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.MinimizeButton)
+        Me.Controls.Add(Me.CloseButton)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.PictureBox2)

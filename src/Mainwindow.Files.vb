@@ -294,7 +294,7 @@ Partial Public Class Mainwindow
     End Sub
 
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+    Private Sub DonateLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles DonateLink.LinkClicked
         Dim donate_url As String
         donate_url = "https://www.paypal.com/us/webapps/mpp/send-money-online"
         Process.Start(donate_url)

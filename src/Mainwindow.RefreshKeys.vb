@@ -37,7 +37,7 @@ Partial Public Class Mainwindow
     ''' it was saved elsewhere. The hash is computed only after all fields are filled, so it always
     ''' matches the codes currently shown.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshKeys.Click
+    Private Sub RefreshKeys_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshKeys.Click
         RefreshKeys.BackgroundImage = My.Resources.Button12
 
         ' Each code is floor(draw * Powerlevel.Value + 1000), so no code is below 1000. For

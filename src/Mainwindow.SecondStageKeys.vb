@@ -149,11 +149,11 @@ Partial Public Class Mainwindow
     ''' <summary>
     ''' Application.Exit closes every form, including the hidden splash screen, so the process ends.
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub CloseButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.Click
         Application.Exit()
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub MinimizeButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizeButton.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub
 End Class

@@ -45,7 +45,7 @@ Partial Public Class Mainwindow
     ''' </summary>
     Friend WithEvents SaveTextFileDialog As System.Windows.Forms.SaveFileDialog
     Friend WithEvents OpenTextFileDialog As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents DonateLink As System.Windows.Forms.LinkLabel
     Friend WithEvents RefreshKeys As System.Windows.Forms.Button
     ''' <summary>
     ''' The Friend fields are visible to any code in this assembly, not only to this form, so
@@ -86,8 +86,8 @@ Partial Public Class Mainwindow
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents CloseButton As System.Windows.Forms.Button
+    Friend WithEvents MinimizeButton As System.Windows.Forms.Button
 
     ''' <summary>
     ''' Window drag state, kept as ordinary fields rather than controls, so the designer neither

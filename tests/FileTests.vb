@@ -105,7 +105,7 @@ Public Class FileTests
         Environment.SetEnvironmentVariable("PATH", stubs & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
         Environment.SetEnvironmentVariable("XDG_OPEN_LOG", log)
         Using w = Open()
-            Raise(w.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(w.LinkLabel1.Links(0)))
+            Raise(w.DonateLink, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(w.DonateLink.Links(0)))
             Assert.True(WaitUntil(Function() IO.File.Exists(log)))
             Pump(100)
             Assert.Equal({"https://www.paypal.com/us/webapps/mpp/send-money-online"}, IO.File.ReadAllLines(log))

@@ -61,7 +61,7 @@ Public Class StartAndWindowTests
             Raise(w, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 60, 30, 0))
             Assert.Equal(left + 5, w.Left)
 
-            w.Button2.PerformClick()
+            w.MinimizeButton.PerformClick()
             Assert.True(WaitUntil(Function() w.WindowState = FormWindowState.Minimized, 2000))
         End Using
     End Sub
@@ -72,7 +72,7 @@ Public Class StartAndWindowTests
         Dim w = Open()
         splash.Show()
         splash.Hide()
-        w.Button1.PerformClick()
+        w.CloseButton.PerformClick()
         Pump(100)
         Assert.True(w.IsDisposed Or Not w.Visible)
         Assert.Empty(Application.OpenForms.Cast(Of Form))
