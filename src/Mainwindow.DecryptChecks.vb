@@ -14,7 +14,7 @@ Partial Public Class Mainwindow
             ' Reached only when the outer digit check failed. "Key Needed" is reported as a
             ' missing key rather than as non-digits.
             If MasterKey.Text = "Key Needed" Then
-                MsgBox("Master Key is required.", "16", "Dncryption Error")
+                MsgBox("Master Key is required.", MsgBoxStyle.Critical, "Dncryption Error")
                 ' Show only the settings panel so the user is sent to the settings. Each failing
                 ' branch repeats these four lines.
                 EncryptionPanel.Visible = False
@@ -23,7 +23,7 @@ Partial Public Class Mainwindow
                 DecryptionPanel.Visible = False
                 Exit Sub
             ElseIf MasterKey.Text.Length = 0 Then
-                MsgBox("Master Key is required.", "16", "Dncryption Error")
+                MsgBox("Master Key is required.", MsgBoxStyle.Critical, "Dncryption Error")
                 EncryptionPanel.Visible = False
                 AboutPanel.Visible = False
                 AlgorithmSettingsPanel.Visible = True
@@ -31,7 +31,7 @@ Partial Public Class Mainwindow
                 Exit Sub
             Else
                 ' Any other key text containing a non-digit ends up here.
-                MsgBox("Master Key contained non-digits. Please go back and use numbers only!", "16", "Dncryption Error")
+                MsgBox("Master Key contained non-digits. Please go back and use numbers only!", MsgBoxStyle.Critical, "Dncryption Error")
                 EncryptionPanel.Visible = False
                 AboutPanel.Visible = False
                 AlgorithmSettingsPanel.Visible = True
@@ -42,7 +42,7 @@ Partial Public Class Mainwindow
 
         ' Step 3: Make ABSOLUTELY Sure the text box isn't empty
         If EncryptedText.Text.Length = 0 Then
-            MsgBox("Please enter at least one number in the Encrypted Text Box.", "16", "Decryption Error")
+            MsgBox("Please enter at least one number in the Encrypted Text Box.", MsgBoxStyle.Critical, "Decryption Error")
             Exit Sub
         End If
 
@@ -54,52 +54,52 @@ Partial Public Class Mainwindow
             ' so "ab" and "abc" pass as different. Each key is compared with the other nine, so
             ' every pair is tested twice and the first match exits.
             If NumtoWord0.Text = NumtoWord1.Text Or NumtoWord0.Text = NumtoWord2.Text Or NumtoWord0.Text = NumtoWord3.Text Or NumtoWord0.Text = NumtoWord4.Text Or NumtoWord0.Text = NumtoWord5.Text Or NumtoWord0.Text = NumtoWord6.Text Or NumtoWord0.Text = NumtoWord7.Text Or NumtoWord0.Text = NumtoWord8.Text Or NumtoWord0.Text = NumtoWord9.Text Then
-                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
             End If
 
             If NumtoWord1.Text = NumtoWord0.Text Or NumtoWord1.Text = NumtoWord2.Text Or NumtoWord1.Text = NumtoWord3.Text Or NumtoWord1.Text = NumtoWord4.Text Or NumtoWord1.Text = NumtoWord5.Text Or NumtoWord1.Text = NumtoWord6.Text Or NumtoWord1.Text = NumtoWord7.Text Or NumtoWord1.Text = NumtoWord8.Text Or NumtoWord1.Text = NumtoWord9.Text Then
-                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
             End If
 
             If NumtoWord2.Text = NumtoWord0.Text Or NumtoWord2.Text = NumtoWord1.Text Or NumtoWord2.Text = NumtoWord3.Text Or NumtoWord2.Text = NumtoWord4.Text Or NumtoWord2.Text = NumtoWord5.Text Or NumtoWord2.Text = NumtoWord6.Text Or NumtoWord2.Text = NumtoWord7.Text Or NumtoWord2.Text = NumtoWord8.Text Or NumtoWord2.Text = NumtoWord9.Text Then
-                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
             End If
 
             If NumtoWord3.Text = NumtoWord0.Text Or NumtoWord3.Text = NumtoWord1.Text Or NumtoWord3.Text = NumtoWord2.Text Or NumtoWord3.Text = NumtoWord4.Text Or NumtoWord3.Text = NumtoWord5.Text Or NumtoWord3.Text = NumtoWord6.Text Or NumtoWord3.Text = NumtoWord7.Text Or NumtoWord3.Text = NumtoWord8.Text Or NumtoWord3.Text = NumtoWord9.Text Then
-                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
             End If
 
             If NumtoWord4.Text = NumtoWord0.Text Or NumtoWord4.Text = NumtoWord1.Text Or NumtoWord4.Text = NumtoWord2.Text Or NumtoWord4.Text = NumtoWord3.Text Or NumtoWord4.Text = NumtoWord5.Text Or NumtoWord4.Text = NumtoWord6.Text Or NumtoWord4.Text = NumtoWord7.Text Or NumtoWord4.Text = NumtoWord8.Text Or NumtoWord4.Text = NumtoWord9.Text Then
-                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
             End If
 
             If NumtoWord5.Text = NumtoWord0.Text Or NumtoWord5.Text = NumtoWord1.Text Or NumtoWord5.Text = NumtoWord2.Text Or NumtoWord5.Text = NumtoWord3.Text Or NumtoWord5.Text = NumtoWord4.Text Or NumtoWord5.Text = NumtoWord6.Text Or NumtoWord5.Text = NumtoWord7.Text Or NumtoWord5.Text = NumtoWord8.Text Or NumtoWord5.Text = NumtoWord9.Text Then
-                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
             End If
 
             If NumtoWord6.Text = NumtoWord0.Text Or NumtoWord6.Text = NumtoWord1.Text Or NumtoWord6.Text = NumtoWord2.Text Or NumtoWord6.Text = NumtoWord3.Text Or NumtoWord6.Text = NumtoWord4.Text Or NumtoWord6.Text = NumtoWord5.Text Or NumtoWord6.Text = NumtoWord7.Text Or NumtoWord6.Text = NumtoWord8.Text Or NumtoWord6.Text = NumtoWord9.Text Then
-                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
             End If
 
             If NumtoWord7.Text = NumtoWord0.Text Or NumtoWord7.Text = NumtoWord1.Text Or NumtoWord7.Text = NumtoWord2.Text Or NumtoWord7.Text = NumtoWord3.Text Or NumtoWord7.Text = NumtoWord4.Text Or NumtoWord7.Text = NumtoWord5.Text Or NumtoWord7.Text = NumtoWord6.Text Or NumtoWord7.Text = NumtoWord8.Text Or NumtoWord7.Text = NumtoWord9.Text Then
-                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
             End If
 
             If NumtoWord8.Text = NumtoWord0.Text Or NumtoWord8.Text = NumtoWord1.Text Or NumtoWord8.Text = NumtoWord2.Text Or NumtoWord8.Text = NumtoWord3.Text Or NumtoWord8.Text = NumtoWord4.Text Or NumtoWord8.Text = NumtoWord5.Text Or NumtoWord8.Text = NumtoWord6.Text Or NumtoWord8.Text = NumtoWord7.Text Or NumtoWord8.Text = NumtoWord9.Text Then
-                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
             End If
 
             If NumtoWord9.Text = NumtoWord0.Text Or NumtoWord9.Text = NumtoWord1.Text Or NumtoWord9.Text = NumtoWord2.Text Or NumtoWord9.Text = NumtoWord3.Text Or NumtoWord9.Text = NumtoWord4.Text Or NumtoWord9.Text = NumtoWord5.Text Or NumtoWord9.Text = NumtoWord6.Text Or NumtoWord9.Text = NumtoWord7.Text Or NumtoWord9.Text = NumtoWord8.Text Then
-                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys contains duplicated characters. Only use different chracters in each key", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
             End If
 
@@ -107,63 +107,63 @@ Partial Public Class Mainwindow
             If NumtoWord0.Text.Length = 0 Then ' if the textbox is empty alert the user
                 ' Only a single blank key reaches this message, because two blanks already failed
                 ' the duplicate check above.
-                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
             End If
 
             If NumtoWord1.Text.Length = 0 Then ' if the textbox is empty alert the user
-                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
             End If
 
             If NumtoWord2.Text.Length = 0 Then ' if the textbox is empty alert the user
-                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
 
             End If
 
             If NumtoWord3.Text.Length = 0 Then ' if the textbox is empty alert the user
-                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
             End If
 
             If NumtoWord4.Text.Length = 0 Then ' if the textbox is empty alert the user
-                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
             End If
 
             If NumtoWord5.Text.Length = 0 Then ' if the textbox is empty alert the user
-                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
             End If
 
             If NumtoWord6.Text.Length = 0 Then ' if the textbox is empty alert the user
-                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
             End If
 
             If NumtoWord7.Text.Length = 0 Then ' if the textbox is empty alert the user
-                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
             End If
 
             If NumtoWord8.Text.Length = 0 Then ' if the textbox is empty alert the user
-                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
             End If
 
             If NumtoWord9.Text.Length = 0 Then ' if the textbox is empty alert the user
-                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", "16", "Decryption Error")
+                MsgBox("Your Second Algorithm Keys needs to be filled. Please make sure all the fields are filled", MsgBoxStyle.Critical, "Decryption Error")
                 Exit Sub
             End If
         End If
 
 
         ' Step 4: Make sure all algo levels exist
-        If qNumValue.Text.Length = "0" Then
+        If qNumValue.Text.Length = 0 Then
             ' The status bar keeps this error after the message box is dismissed.
             MainStatus.Text = "Error: 1st Algorithm contained no keys."
-            MsgBox("Algorithm level can't be blank. Please refresh the keys", "16", "Decryption Error")
+            MsgBox("Algorithm level can't be blank. Please refresh the keys", MsgBoxStyle.Critical, "Decryption Error")
             EncryptionPanel.Visible = False
             AboutPanel.Visible = False
             AlgorithmSettingsPanel.Visible = True

@@ -136,7 +136,7 @@ Partial Public Class Mainwindow
             DecryptedText.Clear()
             MainStatus.Text = "Decryption Error: Incorrect Algorithm or master key."
             DecryptionTime.Enabled = False
-            MsgBox("Unable to decrypt message, Please use the correct algorithm (file) and master key.", "16", "Decryption Error")
+            MsgBox("Unable to decrypt message, Please use the correct algorithm (file) and master key.", MsgBoxStyle.Critical, "Decryption Error")
         Else
             EncryptedText.Clear()
             MainStatus.Text = "Decryption successful."

@@ -114,10 +114,10 @@ Partial Public Class Mainwindow
 
         ' INSPECT FOR 0 AND NON DIGIT INPUT
         If Char.IsDigit(e.KeyChar) = False And Char.IsControl(e.KeyChar) = False Then e.Handled = True : MsgBox("Master key can only contain digits. Please correct your key.",
-                                                                                                                 CInt("16"), "Master key Error") _
+                                                                                                                 MsgBoxStyle.Critical, "Master key Error") _
                                                                                                                 : MasterKey.Clear()
-        If MasterKey.Text.Length = "0" And e.KeyChar = "0" Then e.Handled = True : MsgBox("0 can't be first in the master key. Please correct your key.",
-                                                                                         CInt("16"), "Master key Error") _
+        If MasterKey.Text.Length = 0 And e.KeyChar = "0" Then e.Handled = True : MsgBox("0 can't be first in the master key. Please correct your key.",
+                                                                                         MsgBoxStyle.Critical, "Master key Error") _
                                                                                         : MasterKey.Clear()
     End Sub
 

@@ -23,10 +23,9 @@ Partial Public Class Mainwindow
     Private Sub NumtoWord0_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles NumtoWord0.KeyPress
         'Only letters for keys.
         If Char.IsLetter(e.KeyChar) = False And Char.IsControl(e.KeyChar) = False Then
-            ' Marking the key as handled drops it before the message box shows. Style 16 gives the
-            ' critical icon.
+            ' Marking the key as handled drops it before the message box shows.
             e.Handled = True
-            MsgBox("Please use only letters.", "16", "2nd Algorithm Keys error")
+            MsgBox("Please use only letters.", MsgBoxStyle.Critical, "2nd Algorithm Keys error")
         End If
     End Sub
 
@@ -39,7 +38,7 @@ Partial Public Class Mainwindow
         e.KeyChar = Char.ToUpper(e.KeyChar)
         If Char.IsLetter(e.KeyChar) = False And Char.IsControl(e.KeyChar) = False Then
             e.Handled = True
-            MsgBox("Please use only letters.", "16", "2nd Algorithm Keys error")
+            MsgBox("Please use only letters.", MsgBoxStyle.Critical, "2nd Algorithm Keys error")
         End If
     End Sub
 
@@ -50,7 +49,7 @@ Partial Public Class Mainwindow
         'Only letters for keys.
         If Char.IsLetter(e.KeyChar) = False And Char.IsControl(e.KeyChar) = False Then
             e.Handled = True
-            MsgBox("Please use only letters.", "16", "2nd Algorithm Keys error")
+            MsgBox("Please use only letters.", MsgBoxStyle.Critical, "2nd Algorithm Keys error")
         End If
     End Sub
 
@@ -62,7 +61,7 @@ Partial Public Class Mainwindow
         e.KeyChar = Char.ToUpper(e.KeyChar)
         If Char.IsLetter(e.KeyChar) = False And Char.IsControl(e.KeyChar) = False Then
             e.Handled = True
-            MsgBox("Please use only letters.", "16", "2nd Algorithm Keys error")
+            MsgBox("Please use only letters.", MsgBoxStyle.Critical, "2nd Algorithm Keys error")
         End If
     End Sub
 
@@ -70,7 +69,7 @@ Partial Public Class Mainwindow
         'Only letters for keys.
         If Char.IsLetter(e.KeyChar) = False And Char.IsControl(e.KeyChar) = False Then
             e.Handled = True
-            MsgBox("Please use only letters.", "16", "2nd Algorithm Keys error")
+            MsgBox("Please use only letters.", MsgBoxStyle.Critical, "2nd Algorithm Keys error")
         End If
     End Sub
 
@@ -78,7 +77,7 @@ Partial Public Class Mainwindow
         'Only letters for keys.
         If Char.IsLetter(e.KeyChar) = False And Char.IsControl(e.KeyChar) = False Then
             e.Handled = True
-            MsgBox("Please use only letters.", "16", "2nd Algorithm Keys error")
+            MsgBox("Please use only letters.", MsgBoxStyle.Critical, "2nd Algorithm Keys error")
         End If
     End Sub
 
@@ -86,7 +85,7 @@ Partial Public Class Mainwindow
         'Only letters for keys.
         If Char.IsLetter(e.KeyChar) = False And Char.IsControl(e.KeyChar) = False Then
             e.Handled = True
-            MsgBox("Please use only letters.", "16", "2nd Algorithm Keys error")
+            MsgBox("Please use only letters.", MsgBoxStyle.Critical, "2nd Algorithm Keys error")
         End If
     End Sub
 
@@ -98,7 +97,7 @@ Partial Public Class Mainwindow
         e.KeyChar = Char.ToUpper(e.KeyChar)
         If Char.IsLetter(e.KeyChar) = False And Char.IsControl(e.KeyChar) = False Then
             e.Handled = True
-            MsgBox("Please use only letters.", "16", "2nd Algorithm Keys error")
+            MsgBox("Please use only letters.", MsgBoxStyle.Critical, "2nd Algorithm Keys error")
         End If
     End Sub
 
@@ -106,7 +105,7 @@ Partial Public Class Mainwindow
         'Only letters for keys.
         If Char.IsLetter(e.KeyChar) = False And Char.IsControl(e.KeyChar) = False Then
             e.Handled = True
-            MsgBox("Please use only letters.", "16", "2nd Algorithm Keys error")
+            MsgBox("Please use only letters.", MsgBoxStyle.Critical, "2nd Algorithm Keys error")
         End If
     End Sub
 
@@ -118,7 +117,7 @@ Partial Public Class Mainwindow
         e.KeyChar = Char.ToUpper(e.KeyChar)
         If Char.IsLetter(e.KeyChar) = False And Char.IsControl(e.KeyChar) = False Then
             e.Handled = True
-            MsgBox("Please use only letters.", "16", "2nd Algorithm Keys error")
+            MsgBox("Please use only letters.", MsgBoxStyle.Critical, "2nd Algorithm Keys error")
         End If
     End Sub
     Private Sub Label96_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label96.Click

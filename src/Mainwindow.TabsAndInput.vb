@@ -10,13 +10,13 @@ Partial Public Class Mainwindow
             ' Marking the key handled keeps the refused character out of the text box.
             e.Handled = True
             ' The message quotes the refused character so the user knows which one was rejected.
-            MsgBox("Encryption can not handle (" & e.KeyChar & ") at this time.", "48", "Textbox Error")
+            MsgBox("Encryption can not handle (" & e.KeyChar & ") at this time.", MsgBoxStyle.Exclamation, "Textbox Error")
         End If
     End Sub
 
     Private Sub MasterKey_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MasterKey.TextChanged
         ' Masking only changes how the key is shown; Text still holds the typed characters.
-        MasterKey.PasswordChar = CType("•", Char)
+        MasterKey.PasswordChar = "•"c
     End Sub
 
     ''' <summary>
