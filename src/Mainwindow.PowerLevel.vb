@@ -7,41 +7,41 @@ Partial Public Class Mainwindow
         On Error Resume Next
         RefreshKeys.BackgroundImage = My.Resources.Button121
 
-        ' The bar for the slider's band follows the slider value. Other bars here are set to the
-        ' band boundaries 113778 and 481951.
-        If Powerlevel.Value > 3000 And Powerlevel.Value <= 113778 Then
+        ' The bar for the slider's band follows the slider value. Bars of lower bands
+        ' are set full and bars of higher bands empty.
+        If Powerlevel.Value > Powerlevel.Minimum And Powerlevel.Value <= Protectionlevel1.Maximum Then
             Protectionlevel1.Value = Powerlevel.Value
 
-            protectionlevel2.Value = 113778
-            protectionlevel3.Value = 481951
+            protectionlevel2.Value = protectionlevel2.Minimum
+            protectionlevel3.Value = protectionlevel3.Minimum
         End If
 
         ' Example: a slider value of 200000 sets the bars to 113778, 200000 and 481951.
-        If Powerlevel.Value > 113778 And Powerlevel.Value <= 481951 Then
-            Protectionlevel1.Value = 113778
+        If Powerlevel.Value > Protectionlevel1.Maximum And Powerlevel.Value <= protectionlevel2.Maximum Then
+            Protectionlevel1.Value = Protectionlevel1.Maximum
 
             protectionlevel2.Value = Powerlevel.Value
-            protectionlevel3.Value = 481951
+            protectionlevel3.Value = protectionlevel3.Minimum
         End If
-        If Powerlevel.Value > 481951 And Powerlevel.Value < 999999 Then
+        If Powerlevel.Value > protectionlevel2.Maximum And Powerlevel.Value < Powerlevel.Maximum Then
 
 
-            Protectionlevel1.Value = 113778
-            protectionlevel2.Value = 481951
+            Protectionlevel1.Value = Protectionlevel1.Maximum
+            protectionlevel2.Value = protectionlevel2.Maximum
             protectionlevel3.Value = Powerlevel.Value
 
         End If
-        If Powerlevel.Value = 999999 Then
+        If Powerlevel.Value = Powerlevel.Maximum Then
             protectionlevel3.Value = Powerlevel.Value
-            protectionlevel2.Value = 481951
-            Protectionlevel1.Value = 113778
+            protectionlevel2.Value = protectionlevel2.Maximum
+            Protectionlevel1.Value = Protectionlevel1.Maximum
         End If
 
-        If Powerlevel.Value = 3000 Then
+        If Powerlevel.Value = Powerlevel.Minimum Then
 
-            Protectionlevel1.Value = 3000
-            protectionlevel2.Value = 113778
-            protectionlevel3.Value = 481951
+            Protectionlevel1.Value = Protectionlevel1.Minimum
+            protectionlevel2.Value = protectionlevel2.Minimum
+            protectionlevel3.Value = protectionlevel3.Minimum
         End If
 
 
