@@ -267,8 +267,7 @@ Partial Public Class Mainwindow
         If SaveTextFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         If SaveTextFileDialog.FileName = "" Then
         Else
-            Dim SaveText As String = SaveTextFileDialog.FileName
-            Dim fs As FileStream = File.Create(SaveText)
+            Dim fs As FileStream = File.Create(SaveTextFileDialog.FileName)
             Dim inUTF8Encoding As New UTF8Encoding(True)
 
             Dim messages() As Byte =
@@ -288,16 +287,13 @@ Partial Public Class Mainwindow
         If OpenTextFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         If OpenTextFileDialog.SafeFileName = "" Then
         Else
-            Dim o As String = My.Computer.FileSystem.ReadAllText(OpenTextFileDialog.FileName)
-            EncryptedText.Text = o
+            EncryptedText.Text = My.Computer.FileSystem.ReadAllText(OpenTextFileDialog.FileName)
         End If
     End Sub
 
 
     Private Sub DonateLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles DonateLink.LinkClicked
-        Dim donate_url As String
-        donate_url = "https://www.paypal.com/us/webapps/mpp/send-money-online"
-        Process.Start(donate_url)
+        Process.Start("https://www.paypal.com/us/webapps/mpp/send-money-online")
     End Sub
 
 End Class

@@ -8,7 +8,7 @@ Module modINI
     Public Sub writeIni(ByVal iniFileName As String, ByVal Section As String, ByVal ParamName As String, ByVal ParamVal As String)
         ' The result is ignored, so a failed write goes unnoticed. A Nothing value deletes the
         ' key.
-        Dim lResult As Integer = WritePrivateProfileString(Section, ParamName, ParamVal, iniFileName)
+        WritePrivateProfileString(Section, ParamName, ParamVal, iniFileName)
     End Sub
     Public Function ReadIni(ByVal IniFileName As String, ByVal Section As String, ByVal ParamName As String, ByVal ParamDefault As String) As String
         Dim lResult As Long
@@ -18,7 +18,6 @@ Module modINI
         lResult = GetPrivateProfileString(Section, ParamName, ParamDefault, lpReturnedString, Len(lpReturnedString), IniFileName)
         ' The API returns how many characters it copied, so Left strips the space padding. For
         ' example, a value of "ABC" returns 3 and gives "ABC". A missing key gives ParamDefault.
-        Dim strTemp As String = Left(lpReturnedString, CInt(lResult))
-        Return strTemp
+        Return Left(lpReturnedString, CInt(lResult))
     End Function
 End Module
