@@ -40,14 +40,14 @@ Partial Public Class Mainwindow
             End If
         End If
 
-        ' Step 3: Make ABSOLUTELY Sure the text box isn't empty
+        ' Make ABSOLUTELY Sure the text box isn't empty
         If EncryptedText.Text.Length = 0 Then
             MsgBox("Please enter at least one number in the Encrypted Text Box.", MsgBoxStyle.Critical, "Decryption Error")
             Exit Sub
         End If
 
         ' Make sure THE KEYS DON'T CONTAIN DUPLICATES
-        ' Step 1, make sure the seconad algorithm keys don't contain duplicates
+        ' Make sure the second algorithm keys don't contain duplicates
         If Use2ndAlgoKeys.Checked = True Then
             ' Duplicates are checked before blanks, so two or more empty keys are reported as
             ' duplicated, not as unfilled. Whole Text values are compared, not single characters,
@@ -103,7 +103,7 @@ Partial Public Class Mainwindow
                 Exit Sub
             End If
 
-            ' Second we need to make sure all boxes are file out
+            ' Make sure all boxes are filled out
             If NumtoWord0.Text.Length = 0 Then ' if the textbox is empty alert the user
                 ' Only a single blank key reaches this message, because two blanks already failed
                 ' the duplicate check above.
@@ -159,7 +159,7 @@ Partial Public Class Mainwindow
         End If
 
 
-        ' Step 4: Make sure all algo levels exist
+        ' Make sure all algo levels exist
         If qNumValue.Text.Length = 0 Then
             ' The status bar keeps this error after the message box is dismissed.
             MainStatus.Text = "Error: 1st Algorithm contained no keys."
