@@ -265,17 +265,14 @@ Partial Public Class Mainwindow
         DecryptionPanel.Visible = False
         SaveTextFileDialog.InitialDirectory = "My Computer"
         If SaveTextFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
-        If SaveTextFileDialog.FileName = "" Then
-        Else
-            Dim fs As FileStream = File.Create(SaveTextFileDialog.FileName)
-            Dim inUTF8Encoding As New UTF8Encoding(True)
+        Dim fs As FileStream = File.Create(SaveTextFileDialog.FileName)
+        Dim inUTF8Encoding As New UTF8Encoding(True)
 
-            Dim messages() As Byte =
-                inUTF8Encoding.GetBytes(EncryptedBox.Text)
-            fs.Write(inUTF8Encoding.GetPreamble(), 0, inUTF8Encoding.GetPreamble().Length)
-            fs.Write(messages, 0, messages.Length)
-            fs.Close()
-        End If
+        Dim messages() As Byte =
+            inUTF8Encoding.GetBytes(EncryptedBox.Text)
+        fs.Write(inUTF8Encoding.GetPreamble(), 0, inUTF8Encoding.GetPreamble().Length)
+        fs.Write(messages, 0, messages.Length)
+        fs.Close()
     End Sub
 
     Private Sub OpenTextFile_Click(sender As System.Object, e As System.EventArgs) Handles OpenTextFile.Click
@@ -285,10 +282,7 @@ Partial Public Class Mainwindow
         DecryptionPanel.Visible = True
         OpenTextFileDialog.InitialDirectory = "My Computer"
         If OpenTextFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
-        If OpenTextFileDialog.SafeFileName = "" Then
-        Else
-            EncryptedText.Text = My.Computer.FileSystem.ReadAllText(OpenTextFileDialog.FileName)
-        End If
+        EncryptedText.Text = My.Computer.FileSystem.ReadAllText(OpenTextFileDialog.FileName)
     End Sub
 
 
